@@ -19,6 +19,7 @@ Public Class ScreenClient
         Dim response As HttpResponseMessage = If(form Is Nothing,
             Http.GetAsync(Site & path).Result,
             Http.PostAsync(Site & path, New FormUrlEncodedContent(form)).Result)
+        response.EnsureSuccessStatusCode()
         Address = response.RequestMessage.RequestUri
         Html = response.Content.ReadAsStringAsync().Result
     End Sub
@@ -55,7 +56,7 @@ Public Class ScreenClient
         For Each change In changes
             form(change.Key) = change.Value
         Next
-        If button IsNot Nothing Then form(button) = ""
+        If button IsNot Nothing Then form(button) = "Submit"
         form("__EVENTTARGET") = eventTarget
         form("__EVENTARGUMENT") = eventArgument
         Open(Screen, form)

@@ -51,14 +51,14 @@ Namespace Cylaza.Mediware.CAS.Domain
             End Using
         End Function
 
-        ' Stores each medicine's defaults, replacing those saved before, in one transaction.
+        ' Stores each medicine's defaults, replacing those saved before, in one transaction; a dosage of 0 is none.
         Public Sub SaveDefaultMedicine(medicines As List(Of MedicineDto))
             Using connection As NpgsqlConnection = OpenConnection("")
                 Using transaction As NpgsqlTransaction = connection.BeginTransaction()
                     For Each medicine As MedicineDto In medicines
                         Using command As New NpgsqlCommand(
                             "INSERT INTO medicine_default (medicine_code, dosage, route_code, uom_code, strength, user_code) " &
-                            "VALUES (@code, @dosage, NULLIF(@route, ''), NULLIF(@uom, ''), @strength, @user) " &
+                            "VALUES (@code, NULLIF(@dosage, 0), NULLIF(@route, ''), NULLIF(@uom, ''), @strength, @user) " &
                             "ON CONFLICT (medicine_code) DO UPDATE SET dosage = EXCLUDED.dosage, route_code = EXCLUDED.route_code, " &
                             "uom_code = EXCLUDED.uom_code, strength = EXCLUDED.strength, user_code = EXCLUDED.user_code", connection, transaction)
                             command.Parameters.AddWithValue("code", medicine.MedicineCode)
