@@ -31,7 +31,7 @@ database() {
     pg_ctlcluster "$cluster" main status >/dev/null 2>&1 || { pg_ctlcluster "$cluster" main start; touch "$RUN/postgres-started"; }
     sql() { su postgres -c "psql -q -v ON_ERROR_STOP=1 -c \"$1\"" >/dev/null; }
     if [ "${1:-}" = fresh ] || ! su postgres -c "psql -lqt" | cut -d'|' -f1 | grep -qw emr; then
-        sql "DROP DATABASE IF EXISTS emr"
+        sql "DROP DATABASE IF EXISTS emr WITH (FORCE)"
         sql "DROP ROLE IF EXISTS emr"
         sql "CREATE ROLE emr LOGIN PASSWORD 'emr'"
         sql "CREATE DATABASE emr OWNER emr"
@@ -63,7 +63,7 @@ http {
 CONF
     setsid fastcgi-mono-server4 /applications=/:"$ROOT" /socket=tcp:127.0.0.1:9000 >"$RUN/fastcgi.log" 2>&1 &
     echo $! >"$RUN/fastcgi.pid"
-    nginx -c "$RUN/nginx.conf" -g 'daemon on;' 2>/dev/null || nginx -c "$RUN/nginx.conf"
+    nginx -c "$RUN/nginx.conf"
     for _ in $(seq 60); do
         curl -s -o /dev/null "$SITE/EMR/MedicineDefault.aspx" && return 0
         sleep 1
@@ -81,12 +81,12 @@ stop() {
 mkdir -p "$RUN"
 case "${1:-}" in
     start)
-        install; build; database; stop; serve
+        install; build; stop; database; serve
         echo "serving $SITE/EMR/MedicineDefault.aspx"
         ;;
     test)
         rm -f "$RUN/postgres-started"
-        install; build; database fresh; stop
+        install; build; stop; database fresh
         trap 'stop; [ -f "$RUN/postgres-started" ] && pg_ctlcluster "$(ls /etc/postgresql)" main stop' EXIT
         serve
         SITE_URL=$SITE dotnet test tests/MedicineDefault.Tests.vbproj -nologo
