@@ -1,5 +1,5 @@
 INSERT INTO medicine_category (code, name) VALUES
-    ('TAB', 'Tablets'), ('CAP', 'Capsules'), ('SYR', 'Syrups'), ('INJ', 'Injections');
+    ('TAB', 'Tablets'), ('CAP', 'Capsules'), ('SYR', 'Syrups'), ('INJ', 'Injections'), ('OIN', 'Ointments');
 
 INSERT INTO medicine (code, name, category_code) VALUES
     ('M001', 'Amlodipine 5mg Tablet', 'TAB'),
@@ -16,7 +16,8 @@ INSERT INTO medicine (code, name, category_code) VALUES
     ('M012', 'Ondansetron 4mg Injection', 'INJ'),
     ('M013', 'Paracetamol 500mg Tablet', 'TAB'),
     ('M014', 'Paracetamol 120mg/5ml Syrup', 'SYR'),
-    ('M015', 'Salbutamol 2mg/5ml Syrup', 'SYR');
+    ('M015', 'Salbutamol 2mg/5ml Syrup', 'SYR'),
+    ('M016', 'Whitfield''s Ointment', 'OIN');
 
 INSERT INTO route (code, name) VALUES
     ('PO', 'Oral'), ('IV', 'Intravenous'), ('IM', 'Intramuscular'), ('SC', 'Subcutaneous'), ('TOP', 'Topical');

@@ -28,6 +28,9 @@ Public Class MedicineDefaultTests
         Assert.Equal({"Amoxicillin 125mg/5ml Syrup", "Amoxicillin 250mg Capsule"}, client.Medicines())
         Assert.Contains("id=""tbMedicineAuto""", client.Html)
 
+        client.PostBack(New Dictionary(Of String, String) From {{"txtMedicine", "Whitfield"}}, "btnSearch")
+        Assert.Contains("onclick=""GoToMap('M016','Whitfield\u0027s Ointment' )""", client.Html)
+
         client.PostBack(New Dictionary(Of String, String) From {{"txtMedicine", "no such medicine"}}, "btnSearch")
         Assert.Empty(client.Medicines())
         Assert.DoesNotContain("id=""tbMedicineAuto""", client.Html)

@@ -363,7 +363,7 @@ Namespace ASP
         Public Sub __DataBinding__control21(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As Label = CType(sender, Label)
             Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
-            target.Text = System.Convert.ToString(container.DataItem("ItemName"), System.Globalization.CultureInfo.CurrentCulture)
+            target.Text = System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(container.DataItem("ItemName"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -623,8 +623,8 @@ Namespace ASP
         Public Sub __DataBind__control39(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             Dim container As IDataItemContainer = CType(target.BindingContainer, IDataItemContainer)
-            target.SetDataBoundString(0, System.Convert.ToString(DataBinder.Eval(container, "DataItem.ItemCode"), System.Globalization.CultureInfo.CurrentCulture))
-            target.SetDataBoundString(1, System.Convert.ToString(DataBinder.Eval(container, "DataItem.ItemName"), System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(DataBinder.Eval(container, "DataItem.ItemCode"), System.Globalization.CultureInfo.CurrentCulture))))
+            target.SetDataBoundString(1, System.Web.HttpUtility.HtmlAttributeEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(DataBinder.Eval(container, "DataItem.ItemName"), System.Globalization.CultureInfo.CurrentCulture))))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
