@@ -142,7 +142,7 @@ Partial Public Class EMR_MedicineDefault
             MedicineBll.SaveDefaultMedicine(MedicineList)
             Return True
         Catch ex As Exception
-            RunScript("ShowError('Items cannot be saved.','Error');")
+            RunScript("ShowError('Error','Items cannot be saved.');")
             Return False
         End Try
     End Function
