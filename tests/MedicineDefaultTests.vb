@@ -60,13 +60,13 @@ Public Class MedicineDefaultTests
     Public Sub SaveKeepsTheEditedDefaults()
         Dim client As ScreenClient = Search("Omeprazole")
         client.PostBack(New Dictionary(Of String, String) From {
-            {client.RowFields("txtDosage")(0), "2.5"}, {client.RowFields("txtStrength")(0), "20 mg"},
+            {client.RowFields("txtDosage")(0), "2.5"}, {client.RowFields("txtStrength")(0), "1'000 mg"},
             {client.RowFields("txtRoute")(0), "Oral"}, {client.RowFields("hidRouteCode")(0), "PO"}}, eventTarget:="btSave")
         Assert.Contains("ShowSuccess();", client.Html)
 
         client = Search("omeprazole")
         Assert.Equal("2.5", client.FirstRow("txtDosage"))
-        Assert.Equal("20 mg", client.FirstRow("txtStrength"))
+        Assert.Equal("1'000 mg", client.FirstRow("txtStrength"))
         Assert.Equal("Oral", client.FirstRow("txtRoute"))
         Assert.Equal("PO", client.FirstRow("hidRouteCode"))
     End Sub

@@ -52,6 +52,7 @@ Namespace Cylaza.Mediware.CAS.Domain
         End Function
 
         ' Stores each medicine's defaults, replacing those saved before, in one transaction; a dosage of 0 is none.
+        ' The page hands the strength with its apostrophes doubled, as in an SQL literal; it is stored as typed.
         Public Sub SaveDefaultMedicine(medicines As List(Of MedicineDto))
             Using connection As NpgsqlConnection = OpenConnection("")
                 Using transaction As NpgsqlTransaction = connection.BeginTransaction()
@@ -65,7 +66,7 @@ Namespace Cylaza.Mediware.CAS.Domain
                             command.Parameters.AddWithValue("dosage", CDec(medicine.defaultDosage))
                             command.Parameters.AddWithValue("route", medicine.DefaultRouteCode)
                             command.Parameters.AddWithValue("uom", medicine.DefaultUOMCode)
-                            command.Parameters.AddWithValue("strength", medicine.DefaultStrength)
+                            command.Parameters.AddWithValue("strength", medicine.DefaultStrength.Replace("''", "'"))
                             command.Parameters.AddWithValue("user", medicine.UserCode)
                             command.ExecuteNonQuery()
                         End Using
