@@ -65,7 +65,7 @@ CONF
     echo $! >"$RUN/fastcgi.pid"
     nginx -c "$RUN/nginx.conf"
     for _ in $(seq 60); do
-        curl -s -o /dev/null "$SITE/EMR/MedicineDefault.aspx" && return 0
+        curl -sf -o /dev/null "$SITE/EMR/MedicineDefault.aspx" && return 0
         sleep 1
     done
     echo "the site did not answer; see $RUN/fastcgi.log" >&2
