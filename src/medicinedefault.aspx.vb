@@ -109,12 +109,11 @@ Partial Public Class EMR_MedicineDefault
         Try
             Dim MedicineList As New List(Of MedicineDto)
             Dim MedicineBll As New MedicineBLL
-            Dim txtRowUOM As New HtmlInputText
-            Dim txtRoute As New HtmlInputText
+            Dim txtRowUOM As HtmlInputText
+            Dim txtRoute As HtmlInputText
             With grdMedicine
                 For i As Integer = 0 To grdMedicine.Rows.Count - 1
                     Dim Medicine As New Cylaza.Mediware.CAS.Core.MedicineDto
-                    Dim CheckBox As New HtmlInputCheckBox
                     Medicine.MedicineCode = CType(.Rows(i).FindControl("hidItemCode"), HtmlInputHidden).Value
                     Medicine.DefaultRouteCode = CType(.Rows(i).FindControl("hidRouteCode"), HtmlInputHidden).Value
                     Medicine.DefaultUOMCode = CType(.Rows(i).FindControl("hidUOMCode"), HtmlInputHidden).Value
