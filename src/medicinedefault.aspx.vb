@@ -110,7 +110,7 @@ Partial Public Class EMR_MedicineDefault
             Dim MedicineList As New List(Of MedicineDto)
             Dim MedicineBll As New MedicineBLL
             Dim txtRowUOM As HtmlInputText
-            Dim txtRoute As HtmlInputText
+            Dim txtRowRoute As HtmlInputText
             With grdMedicine
                 For i As Integer = 0 To grdMedicine.Rows.Count - 1
                     Dim Medicine As New Cylaza.Mediware.CAS.Core.MedicineDto
@@ -121,7 +121,7 @@ Partial Public Class EMR_MedicineDefault
                     Medicine.UserCode = Session("UserCode")
                     Medicine.defaultDosage = Val(CType(.Rows(i).FindControl("txtDosage"), HtmlInputText).Value)
                     txtRowUOM = CType(.Rows(i).FindControl("txtUOM"), HtmlInputText)
-                    txtRoute = CType(.Rows(i).FindControl("txtRoute"), HtmlInputText)
+                    txtRowRoute = CType(.Rows(i).FindControl("txtRoute"), HtmlInputText)
 
                     If txtRowUOM.Value.Trim <> "" And Medicine.DefaultUOMCode = "" Then
                         txtRowUOM.Focus()
@@ -129,8 +129,8 @@ Partial Public Class EMR_MedicineDefault
                         Return False
                     End If
 
-                    If txtRoute.Value.Trim <> "" And Medicine.DefaultRouteCode = "" Then
-                        txtRoute.Focus()
+                    If txtRowRoute.Value.Trim <> "" And Medicine.DefaultRouteCode = "" Then
+                        txtRowRoute.Focus()
                         RunScript("ShowError('Error','Enter valid route.');")
                         Return False
                     End If
