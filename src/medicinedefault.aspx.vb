@@ -119,7 +119,7 @@ Partial Public Class EMR_MedicineDefault
                     Medicine.DefaultUOMCode = CType(.Rows(i).FindControl("hidUOMCode"), HtmlInputHidden).Value
                     Medicine.DefaultStrength = CType(.Rows(i).FindControl("txtStrength"), HtmlInputText).Value.Replace("'", "''")
                     Medicine.UserCode = Session("UserCode")
-                    Medicine.defaultDosage = Val(CType(.Rows(i).FindControl("txtDosage"), HtmlInputText).Value)
+                    Medicine.DefaultDosage = Val(CType(.Rows(i).FindControl("txtDosage"), HtmlInputText).Value)
                     txtRowUOM = CType(.Rows(i).FindControl("txtUOM"), HtmlInputText)
                     txtRowRoute = CType(.Rows(i).FindControl("txtRoute"), HtmlInputText)
 

@@ -6,6 +6,6 @@ Namespace Cylaza.Mediware.CAS.Core
         Public Property DefaultUOMCode As String
         Public Property DefaultStrength As String
         Public Property UserCode As String
-        Public Property defaultDosage As Double
+        Public Property DefaultDosage As Double
     End Class
 End Namespace

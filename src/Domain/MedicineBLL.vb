@@ -63,7 +63,7 @@ Namespace Cylaza.Mediware.CAS.Domain
                             "ON CONFLICT (medicine_code) DO UPDATE SET dosage = EXCLUDED.dosage, route_code = EXCLUDED.route_code, " &
                             "uom_code = EXCLUDED.uom_code, strength = EXCLUDED.strength, user_code = EXCLUDED.user_code", connection, transaction)
                             command.Parameters.AddWithValue("code", medicine.MedicineCode)
-                            command.Parameters.AddWithValue("dosage", CDec(medicine.defaultDosage))
+                            command.Parameters.AddWithValue("dosage", CDec(medicine.DefaultDosage))
                             command.Parameters.AddWithValue("route", medicine.DefaultRouteCode)
                             command.Parameters.AddWithValue("uom", medicine.DefaultUOMCode)
                             command.Parameters.AddWithValue("strength", medicine.DefaultStrength.Replace("''", "'"))
